@@ -96,6 +96,7 @@
         '
         Me.MnTextBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MnTextBox2.Binding.DataBinder = Me.DeviceProfileDataBinder
         Me.MnTextBox2.Binding.ReadColumnName = "rstdpPassword"
         Me.MnTextBox2.Binding.WriteColumnName = "Password"
         Me.MnTextBox2.Location = New System.Drawing.Point(256, 104)

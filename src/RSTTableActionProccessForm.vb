@@ -31,6 +31,88 @@ Partial Public Class RSTTableActionProccessForm
 
 #End Region
 
+#Region "Event Handlers"
+    ''' <summary>
+    ''' Runs cQueryStatment with the seventeen filter values in the procedure's order, DBNull for an
+    ''' empty field, and shows the actions in MnDataGrid1.
+    ''' </summary>
+    Private Sub btnView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnView.Click
+        Dim command As OdbcCommand = GetCommand(cQueryStatment, FromCodeTextBox.Value, ToCodeTextBox.Value, _
+            FromEditDateDateBox.Value, ToEditDateDateBox.Value, FromEditTimeTimeBox.Value, ToEditTimeTimeBox.Value, _
+            TableLookup.Value, ActionTypeCheckedListBox.Value, ColorComboBox.Value, FromActionDateDateBox.Value, _
+            ToActionDateDateBox.Value, FromActionTimeTimeBox.Value, ToActionTimeTimeBox.Value, _
+            FromDurationTimeBox.Value, ToDurationTimeBox.Value, clSeLevels.Value, txtAddress.Value)
+        MnDataGrid1.DataSource = GetTable(command)
+    End Sub
+
+    ''' <summary>Prints the rows shown in MnDataGrid1, headed by the screen's caption and footed by the date.</summary>
+    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        gReportHeader = New ReportHeader(Text)
+        gReportFooter = New Footer(Date.Now.ToString())
+        GridReport.Print(MnDataGrid1, gReportHeader, gReportFooter)
+    End Sub
+
+    Private Sub btnColumns_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnColumns.Click
+        MnDataGrid1.ShowColumnsDialog()
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Close()
+    End Sub
+
+    ''' <summary>Shows the selected action, column by column; does nothing when no row is selected.</summary>
+    Private Sub mnuOpenAction_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim row As DataGridViewRow = MnDataGrid1.CurrentRow
+        If row Is Nothing Then Return
+        MessageBox.Show(String.Join(vbCrLf, From column In MnDataGrid1.Columns.Cast(Of DataGridViewColumn)() _
+            Where column.Visible Order By column.DisplayIndex _
+            Select column.HeaderText & ": " & CStr(row.Cells(column.Index).FormattedValue)), Text)
+    End Sub
+
+    ''' <summary>
+    ''' Sets the order and width of the result columns, code first. Any column not named below
+    ''' keeps the grid's default order and width.
+    ''' </summary>
+    Private Sub MnDataGrid1_PreparingGeneratedColumnStyles(ByVal sender As Object, ByVal e As SharedLibrary.SLDataGrid.DefaultColumnSettingsCollection) Handles MnDataGrid1.PreparingGeneratedColumnStyles
+        Dim its As SLDataGrid.DefaultColumnSettings
+        Dim key As String
+
+        For Each its In e
+            ' Both the mapping name and each key are lowercased, so the match ignores case.
+            key = its.MappingName.ToLower
+
+            If (key = "rsttaCode".ToLower) Then
+                its.Order = 0
+                its.Width = 50
+
+            ElseIf (key = "rsttaTable_ID_value".ToLower) Then
+                its.Order = 1
+                its.Width = 110
+
+            ElseIf (key = "rsttaTableActionType_ID_value".ToLower) Then
+                its.Order = 2
+                its.Width = 90
+
+            ElseIf (key = "rsttaActionDate".ToLower) Then
+                its.Order = 3
+                its.Width = 70
+
+            ElseIf (key = "rsttaActionTime".ToLower) Then
+                its.Order = 4
+                its.Width = 60
+
+            ElseIf (key = "rsttaDuration".ToLower) Then
+                its.Order = 5
+                its.Width = 60
+
+            ElseIf (key = "rsttaAddress".ToLower) Then
+                its.Order = 6
+                its.Width = 120
+            End If
+        Next
+    End Sub
+#End Region
+
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' The disposing flag is false when called from the finalizer, where managed objects must
