@@ -349,11 +349,11 @@ Namespace MNCommonLibrary
         Private Sub SaveRows(ByVal masterKey As Object)
             Grid.EndEdit()
             Dim kept As New List(Of Object)
+            Dim columns As List(Of String) = Grid.HostedControls.Select(Function(c) CStr(c.Binding.WriteColumnName)).ToList()
+            columns.Add(ForiegnKeyName.WriteColumnName)
             For Each row As DataGridViewRow In Grid.Rows
                 If row.IsNewRow Then Continue For
-                Dim columns As List(Of String) = Grid.HostedControls.Select(Function(c) CStr(c.Binding.WriteColumnName)).ToList()
                 Dim values As List(Of Object) = Grid.HostedControls.Select(Function(c) Grid.CellValue(row, c)).ToList()
-                columns.Add(ForiegnKeyName.WriteColumnName)
                 values.Add(masterKey)
                 kept.Add(WriteRow(If(row.Tag, DBNull.Value), columns, values))
             Next

@@ -16,12 +16,11 @@ Public Class RSTTableActionProccessFormTests
     End Function
 
     <Fact()> Public Sub ViewListsTheActionsOfTheCodeRangeAndTypes()
-        Using form As New RSTTableActionProccessForm()
-            form.Show()
-            form.FromCodeTextBox.Text = "101"
-            form.ToCodeTextBox.Text = "102"
-            form.ActionTypeCheckedListBox.SetItemChecked(1, True)
-            form.btnView.PerformClick()
+        Using form As RSTTableActionProccessForm = Viewed(Sub(f)
+                                                               f.FromCodeTextBox.Text = "101"
+                                                               f.ToCodeTextBox.Text = "102"
+                                                               f.ActionTypeCheckedListBox.SetItemChecked(1, True)
+                                                           End Sub)
             Assert.Equal({102, "طلب"}, {form.MnDataGrid1.Rows(0).Cells("rsttaCode").Value, form.MnDataGrid1.Rows(0).Cells("rsttaTableActionType_ID_value").Value})
             Assert.Equal(1, form.MnDataGrid1.Rows.Count)
             Assert.Equal(6, form.MnDataGrid1.Columns("rsttaAddress").DisplayIndex)
