@@ -37,12 +37,11 @@ Partial Public Class RSTTableActionProccessForm
     ''' empty field, and shows the actions in MnDataGrid1.
     ''' </summary>
     Private Sub btnView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnView.Click
-        Dim command As OdbcCommand = GetCommand(cQueryStatment, FromCodeTextBox.Value, ToCodeTextBox.Value, _
+        MnDataGrid1.DataSource = GetTable(GetCommand(cQueryStatment, FromCodeTextBox.Value, ToCodeTextBox.Value, _
             FromEditDateDateBox.Value, ToEditDateDateBox.Value, FromEditTimeTimeBox.Value, ToEditTimeTimeBox.Value, _
             TableLookup.Value, ActionTypeCheckedListBox.Value, ColorComboBox.Value, FromActionDateDateBox.Value, _
             ToActionDateDateBox.Value, FromActionTimeTimeBox.Value, ToActionTimeTimeBox.Value, _
-            FromDurationTimeBox.Value, ToDurationTimeBox.Value, clSeLevels.Value, txtAddress.Value)
-        MnDataGrid1.DataSource = GetTable(command)
+            FromDurationTimeBox.Value, ToDurationTimeBox.Value, clSeLevels.Value, txtAddress.Value))
     End Sub
 
     ''' <summary>Prints the rows shown in MnDataGrid1, headed by the screen's caption and footed by the date.</summary>

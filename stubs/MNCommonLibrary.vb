@@ -289,7 +289,7 @@ Namespace MNCommonLibrary
         End Sub
 
         Private Sub AddButton(ByVal text As String, ByVal click As Action)
-            Dim button As New Button() With {.Text = text, .Width = 60, .Margin = New Padding(1), .Name = text}
+            Dim button As New Button() With {.Text = text, .Width = 60, .Margin = New Padding(1)}
             AddHandler button.Click, Sub() click()
             Controls.Add(button)
         End Sub
@@ -386,7 +386,6 @@ Namespace MNCommonLibrary
     ''' </summary>
     Public Class MNDataGrid
         Inherits DataGridView
-        Implements ISupportInitialize
 
         Public ReadOnly GridBinder As New MNDataBinder()
         Public ReadOnly HostedControls As New List(Of Object)
@@ -484,12 +483,6 @@ Namespace MNCommonLibrary
                 dialog.Controls.Add(list)
                 dialog.ShowDialog(FindForm())
             End Using
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 
