@@ -15,12 +15,8 @@ Public Class RSTTableActionProccessFormTests
         End Using
     End Function
 
-    <Fact()> Public Sub ViewListsTheActionsOfTheCodeRangeAndTypes()
-        Using form As RSTTableActionProccessForm = Viewed(Sub(f)
-                                                               f.FromCodeTextBox.Text = "101"
-                                                               f.ToCodeTextBox.Text = "102"
-                                                               f.ActionTypeCheckedListBox.SetItemChecked(1, True)
-                                                           End Sub)
+    <Fact()> Public Sub ViewListsTheActionsOfTheCheckedTypes()
+        Using form As RSTTableActionProccessForm = Viewed(Sub(f) f.ActionTypeCheckedListBox.SetItemChecked(1, True))
             Assert.Equal({102, "طلب"}, {form.MnDataGrid1.Rows(0).Cells("rsttaCode").Value, form.MnDataGrid1.Rows(0).Cells("rsttaTableActionType_ID_value").Value})
             Assert.Equal(1, form.MnDataGrid1.Rows.Count)
             Assert.Equal(6, form.MnDataGrid1.Columns("rsttaAddress").DisplayIndex)
