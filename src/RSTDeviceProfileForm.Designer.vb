@@ -11,32 +11,32 @@
         End If
         MyBase.Dispose(disposing)
     End Sub
-    Friend WithEvents MnControlLabel3 As MNCommonLibrary.MNControlLabel
-    Friend WithEvents MnTextBox1 As MNCommonLibrary.MNTextBox
-    Friend WithEvents MnControlLabel4 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents PasswordControlLabel As MNCommonLibrary.MNControlLabel
+    Friend WithEvents ImeiTextBox As MNCommonLibrary.MNTextBox
+    Friend WithEvents ImeiControlLabel As MNCommonLibrary.MNControlLabel
     Friend WithEvents lblUserName As MNCommonLibrary.MNControlLabel
-    Friend WithEvents MnTextBox3 As MNCommonLibrary.MNTextBox
+    Friend WithEvents TableNumbersTextBox As MNCommonLibrary.MNTextBox
     Friend WithEvents CodeTextBox As MNCommonLibrary.MNTextBox
     Protected WithEvents DeviceProfileDataBinder As MNCommonLibrary.MNDataBinder
-    Friend WithEvents DataGrid1 As MNCommonLibrary.MNDataGrid
+    Friend WithEvents SectionsGrid As MNCommonLibrary.MNDataGrid
     Friend WithEvents LatinNameControlLabel As MNCommonLibrary.MNControlLabel
     Friend WithEvents cboPOSType As MNPOS.PSPosTypeComboBox
     Friend WithEvents GroupBox1 As MNCommonLibrary.MNGroupBox
     Friend WithEvents CodeControlLabel As MNCommonLibrary.MNControlLabel
     Friend WithEvents cboUserName As HSSecurity.SeUserComboBox
-    Friend WithEvents StartDateBox As MNCommonLibrary.MNDateBox
+    Friend WithEvents ToDateDateBox As MNCommonLibrary.MNDateBox
     Friend WithEvents RemarksTextBox As MNCommonLibrary.MNTextBox
-    Friend WithEvents MnCheckBox1 As MNCommonLibrary.MNCheckBox
-    Friend WithEvents RequestDateDateBox As MNCommonLibrary.MNDateBox
+    Friend WithEvents SectionStopCheckBox As MNCommonLibrary.MNCheckBox
+    Friend WithEvents FromDateDateBox As MNCommonLibrary.MNDateBox
     Friend WithEvents lblPOSType As MNCommonLibrary.MNControlLabel
     Friend WithEvents SectionsComboBox As MNRestaurant.RSTSectionsAccordingRestaurantComboBox
-    Friend WithEvents MnTextBox4 As MNCommonLibrary.MNTextBox
+    Friend WithEvents SectionRemarksTextBox As MNCommonLibrary.MNTextBox
     Friend WithEvents NameTextBox As MNCommonLibrary.MNTextBox
     Friend WithEvents LatinNameTextBox As MNCommonLibrary.MNTextBox
     Friend WithEvents RemarksControlLabel As MNCommonLibrary.MNControlLabel
-    Friend WithEvents CheckBox1 As MNCommonLibrary.MNCheckBox
+    Friend WithEvents StopCheckBox As MNCommonLibrary.MNCheckBox
     Friend WithEvents NameControlLabel As MNCommonLibrary.MNControlLabel
-    Friend WithEvents MnTextBox2 As MNCommonLibrary.MNTextBox
+    Friend WithEvents PasswordTextBox As MNCommonLibrary.MNTextBox
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -46,10 +46,10 @@
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.MnControlLabel3 = New MNCommonLibrary.MNControlLabel()
-        Me.MnTextBox2 = New MNCommonLibrary.MNTextBox()
-        Me.MnControlLabel4 = New MNCommonLibrary.MNControlLabel()
-        Me.MnTextBox1 = New MNCommonLibrary.MNTextBox()
+        Me.PasswordControlLabel = New MNCommonLibrary.MNControlLabel()
+        Me.PasswordTextBox = New MNCommonLibrary.MNTextBox()
+        Me.ImeiControlLabel = New MNCommonLibrary.MNControlLabel()
+        Me.ImeiTextBox = New MNCommonLibrary.MNTextBox()
         Me.DeviceProfileDataBinder = New MNCommonLibrary.MNDataBinder()
         Me.lblUserName = New MNCommonLibrary.MNControlLabel()
         Me.cboUserName = New HSSecurity.SeUserComboBox()
@@ -63,68 +63,68 @@
         Me.CodeControlLabel = New MNCommonLibrary.MNControlLabel()
         Me.NameControlLabel = New MNCommonLibrary.MNControlLabel()
         Me.NameTextBox = New MNCommonLibrary.MNTextBox()
-        Me.DataGrid1 = New MNCommonLibrary.MNDataGrid()
-        Me.CheckBox1 = New MNCommonLibrary.MNCheckBox()
+        Me.SectionsGrid = New MNCommonLibrary.MNDataGrid()
+        Me.StopCheckBox = New MNCommonLibrary.MNCheckBox()
         Me.SectionsComboBox = New MNRestaurant.RSTSectionsAccordingRestaurantComboBox()
-        Me.MnTextBox3 = New MNCommonLibrary.MNTextBox()
-        Me.RequestDateDateBox = New MNCommonLibrary.MNDateBox()
-        Me.StartDateBox = New MNCommonLibrary.MNDateBox()
-        Me.MnCheckBox1 = New MNCommonLibrary.MNCheckBox()
-        Me.MnTextBox4 = New MNCommonLibrary.MNTextBox()
+        Me.TableNumbersTextBox = New MNCommonLibrary.MNTextBox()
+        Me.FromDateDateBox = New MNCommonLibrary.MNDateBox()
+        Me.ToDateDateBox = New MNCommonLibrary.MNDateBox()
+        Me.SectionStopCheckBox = New MNCommonLibrary.MNCheckBox()
+        Me.SectionRemarksTextBox = New MNCommonLibrary.MNTextBox()
         Me.GroupBox1 = New MNCommonLibrary.MNGroupBox()
         CType(Me.DeviceProfileDataBinder, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboUserName, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboPOSType, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DataGrid1.GridBinder, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.DataGrid1.SuspendLayout()
+        CType(Me.SectionsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SectionsGrid.GridBinder, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SectionsGrid.SuspendLayout()
         CType(Me.SectionsComboBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'MnControlLabel3
+        'PasswordControlLabel
         '
-        Me.MnControlLabel3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.MnControlLabel3.Caption = New SharedLibrary.DualStrings("كلمة المرور:", "Password:")
-        Me.MnControlLabel3.Control = Me.MnTextBox2
-        Me.MnControlLabel3.Location = New System.Drawing.Point(376, 107)
-        Me.MnControlLabel3.Name = "MnControlLabel3"
-        Me.MnControlLabel3.Size = New System.Drawing.Size(88, 14)
-        Me.MnControlLabel3.TabIndex = 8
+        Me.PasswordControlLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.PasswordControlLabel.Caption = New SharedLibrary.DualStrings("كلمة المرور:", "Password:")
+        Me.PasswordControlLabel.Control = Me.PasswordTextBox
+        Me.PasswordControlLabel.Location = New System.Drawing.Point(376, 107)
+        Me.PasswordControlLabel.Name = "PasswordControlLabel"
+        Me.PasswordControlLabel.Size = New System.Drawing.Size(88, 14)
+        Me.PasswordControlLabel.TabIndex = 8
         '
-        'MnTextBox2
+        'PasswordTextBox
         '
-        Me.MnTextBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.PasswordTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MnTextBox2.Binding.DataBinder = Me.DeviceProfileDataBinder
-        Me.MnTextBox2.Binding.ReadColumnName = "rstdpPassword"
-        Me.MnTextBox2.Binding.WriteColumnName = "Password"
-        Me.MnTextBox2.Location = New System.Drawing.Point(256, 104)
-        Me.MnTextBox2.Name = "MnTextBox2"
-        Me.MnTextBox2.Size = New System.Drawing.Size(120, 20)
-        Me.MnTextBox2.TabIndex = 9
+        Me.PasswordTextBox.Binding.DataBinder = Me.DeviceProfileDataBinder
+        Me.PasswordTextBox.Binding.ReadColumnName = "rstdpPassword"
+        Me.PasswordTextBox.Binding.WriteColumnName = "Password"
+        Me.PasswordTextBox.Location = New System.Drawing.Point(256, 104)
+        Me.PasswordTextBox.Name = "PasswordTextBox"
+        Me.PasswordTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.PasswordTextBox.TabIndex = 9
         '
-        'MnControlLabel4
+        'ImeiControlLabel
         '
-        Me.MnControlLabel4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MnControlLabel4.Caption = New SharedLibrary.DualStrings("هوية الجهاز:", "imei:")
-        Me.MnControlLabel4.Control = Me.MnTextBox1
-        Me.MnControlLabel4.Location = New System.Drawing.Point(376, 83)
-        Me.MnControlLabel4.Name = "MnControlLabel4"
-        Me.MnControlLabel4.Size = New System.Drawing.Size(87, 14)
-        Me.MnControlLabel4.TabIndex = 10
+        Me.ImeiControlLabel.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ImeiControlLabel.Caption = New SharedLibrary.DualStrings("هوية الجهاز:", "imei:")
+        Me.ImeiControlLabel.Control = Me.ImeiTextBox
+        Me.ImeiControlLabel.Location = New System.Drawing.Point(376, 83)
+        Me.ImeiControlLabel.Name = "ImeiControlLabel"
+        Me.ImeiControlLabel.Size = New System.Drawing.Size(87, 14)
+        Me.ImeiControlLabel.TabIndex = 10
         '
-        'MnTextBox1
+        'ImeiTextBox
         '
-        Me.MnTextBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.ImeiTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MnTextBox1.Binding.DataBinder = Me.DeviceProfileDataBinder
-        Me.MnTextBox1.Binding.ReadColumnName = "rstdpImie"
-        Me.MnTextBox1.Binding.WriteColumnName = "Imie"
-        Me.MnTextBox1.Location = New System.Drawing.Point(256, 80)
-        Me.MnTextBox1.Name = "MnTextBox1"
-        Me.MnTextBox1.Size = New System.Drawing.Size(120, 20)
-        Me.MnTextBox1.TabIndex = 11
+        Me.ImeiTextBox.Binding.DataBinder = Me.DeviceProfileDataBinder
+        Me.ImeiTextBox.Binding.ReadColumnName = "rstdpImie"
+        Me.ImeiTextBox.Binding.WriteColumnName = "Imie"
+        Me.ImeiTextBox.Location = New System.Drawing.Point(256, 80)
+        Me.ImeiTextBox.Name = "ImeiTextBox"
+        Me.ImeiTextBox.Size = New System.Drawing.Size(120, 20)
+        Me.ImeiTextBox.TabIndex = 11
         '
         'DeviceProfileDataBinder
         '
@@ -280,40 +280,40 @@
         Me.NameTextBox.Size = New System.Drawing.Size(368, 20)
         Me.NameTextBox.TabIndex = 3
         '
-        'DataGrid1
+        'SectionsGrid
         '
-        Me.DataGrid1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Top) _
+        Me.SectionsGrid.Anchor = CType((((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Top) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.DataGrid1.BufferedRowsCount = 50
-        Me.DataGrid1.GridBinder.DatabaseSideCommitter.InsertStatementLockLevel = SharedLibrary.SLDatabaseSideCommitter.DmlLockLevel.Table
-        Me.DataGrid1.GridBinder.DisplayName = New SharedLibrary.DualStrings(Nothing, Nothing)
-        Me.DataGrid1.GridBinder.ForiegnKeyName = New SharedLibrary.DualColumns("rstdpsrstDeviceProfile_id", "rstDeviceProfile_id")
-        Me.DataGrid1.GridBinder.MasterDataBinder = Me.DeviceProfileDataBinder
-        Me.DataGrid1.GridBinder.ParentMenuAlternativeCaption = New SharedLibrary.DualStrings(Nothing, Nothing)
-        Me.DataGrid1.GridBinder.ParentMenuItemPermission = ""
-        Me.DataGrid1.GridBinder.QueryStatment = "Select * from vrrstDeviceProfileSection"
-        Me.DataGrid1.GridBinder.TimeStampColumnName = New SharedLibrary.DualColumns(Nothing, Nothing)
-        Me.DataGrid1.GridBinder.UniqueTableName = "rstDeviceProfileSection"
-        Me.DataGrid1.GridBinder.Visible = False
-        Me.DataGrid1.HiddenColumnNames = New String() {"rstdpsRowOrder"}
-        Me.DataGrid1.Location = New System.Drawing.Point(8, 160)
-        Me.DataGrid1.Name = "DataGrid1"
-        Me.DataGrid1.Size = New System.Drawing.Size(456, 176)
-        Me.DataGrid1.TabIndex = 17
+        Me.SectionsGrid.BufferedRowsCount = 50
+        Me.SectionsGrid.GridBinder.DatabaseSideCommitter.InsertStatementLockLevel = SharedLibrary.SLDatabaseSideCommitter.DmlLockLevel.Table
+        Me.SectionsGrid.GridBinder.DisplayName = New SharedLibrary.DualStrings(Nothing, Nothing)
+        Me.SectionsGrid.GridBinder.ForiegnKeyName = New SharedLibrary.DualColumns("rstdpsrstDeviceProfile_id", "rstDeviceProfile_id")
+        Me.SectionsGrid.GridBinder.MasterDataBinder = Me.DeviceProfileDataBinder
+        Me.SectionsGrid.GridBinder.ParentMenuAlternativeCaption = New SharedLibrary.DualStrings(Nothing, Nothing)
+        Me.SectionsGrid.GridBinder.ParentMenuItemPermission = ""
+        Me.SectionsGrid.GridBinder.QueryStatment = "Select * from vrrstDeviceProfileSection"
+        Me.SectionsGrid.GridBinder.TimeStampColumnName = New SharedLibrary.DualColumns(Nothing, Nothing)
+        Me.SectionsGrid.GridBinder.UniqueTableName = "rstDeviceProfileSection"
+        Me.SectionsGrid.GridBinder.Visible = False
+        Me.SectionsGrid.HiddenColumnNames = New String() {"rstdpsRowOrder"}
+        Me.SectionsGrid.Location = New System.Drawing.Point(8, 160)
+        Me.SectionsGrid.Name = "SectionsGrid"
+        Me.SectionsGrid.Size = New System.Drawing.Size(456, 176)
+        Me.SectionsGrid.TabIndex = 17
         '
-        'CheckBox1
+        'StopCheckBox
         '
-        Me.CheckBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.CheckBox1.Binding.DataBinder = Me.DeviceProfileDataBinder
-        Me.CheckBox1.Binding.ReadColumnName = "rstdpisStop"
-        Me.CheckBox1.Binding.WriteColumnName = "isStop"
-        Me.CheckBox1.Caption = New SharedLibrary.DualStrings("معطل", "Stop")
-        Me.CheckBox1.Location = New System.Drawing.Point(8, 8)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(56, 16)
-        Me.CheckBox1.TabIndex = 16
-        Me.CheckBox1.Value = False
+        Me.StopCheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.StopCheckBox.Binding.DataBinder = Me.DeviceProfileDataBinder
+        Me.StopCheckBox.Binding.ReadColumnName = "rstdpisStop"
+        Me.StopCheckBox.Binding.WriteColumnName = "isStop"
+        Me.StopCheckBox.Caption = New SharedLibrary.DualStrings("معطل", "Stop")
+        Me.StopCheckBox.Location = New System.Drawing.Point(8, 8)
+        Me.StopCheckBox.Name = "StopCheckBox"
+        Me.StopCheckBox.Size = New System.Drawing.Size(56, 16)
+        Me.StopCheckBox.TabIndex = 16
+        Me.StopCheckBox.Value = False
         '
         'SectionsComboBox
         '
@@ -321,72 +321,72 @@
         Me.SectionsComboBox.Binding.ReadColumnName = "rstdpsSection_ID"
         Me.SectionsComboBox.Binding.WriteColumnName = "Section_ID"
         Me.SectionsComboBox.Caption = New SharedLibrary.DualStrings("الصالة", "Section")
-        Me.SectionsComboBox.GridHosting.HostGrid = Me.DataGrid1
+        Me.SectionsComboBox.GridHosting.HostGrid = Me.SectionsGrid
         Me.SectionsComboBox.Location = New System.Drawing.Point(0, 0)
         Me.SectionsComboBox.Name = "SectionsComboBox"
         Me.SectionsComboBox.Size = New System.Drawing.Size(85, 20)
         Me.SectionsComboBox.TabIndex = 0
         '
-        'MnTextBox3
+        'TableNumbersTextBox
         '
-        Me.MnTextBox3.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MnTextBox3.Binding.ReadColumnName = "rstdpsTableNumbers"
-        Me.MnTextBox3.Binding.WriteColumnName = "TableNumbers"
-        Me.MnTextBox3.Caption = New SharedLibrary.DualStrings("أرقام الطاولات", "Tables No.")
-        Me.MnTextBox3.GridHosting.HostGrid = Me.DataGrid1
-        Me.MnTextBox3.Location = New System.Drawing.Point(0, 20)
-        Me.MnTextBox3.Name = "MnTextBox3"
-        Me.MnTextBox3.Size = New System.Drawing.Size(136, 20)
-        Me.MnTextBox3.TabIndex = 1
+        Me.TableNumbersTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TableNumbersTextBox.Binding.ReadColumnName = "rstdpsTableNumbers"
+        Me.TableNumbersTextBox.Binding.WriteColumnName = "TableNumbers"
+        Me.TableNumbersTextBox.Caption = New SharedLibrary.DualStrings("أرقام الطاولات", "Tables No.")
+        Me.TableNumbersTextBox.GridHosting.HostGrid = Me.SectionsGrid
+        Me.TableNumbersTextBox.Location = New System.Drawing.Point(0, 20)
+        Me.TableNumbersTextBox.Name = "TableNumbersTextBox"
+        Me.TableNumbersTextBox.Size = New System.Drawing.Size(136, 20)
+        Me.TableNumbersTextBox.TabIndex = 1
         '
-        'RequestDateDateBox
+        'FromDateDateBox
         '
-        Me.RequestDateDateBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.RequestDateDateBox.Binding.ReadColumnName = "rstdpsFromDateTime"
-        Me.RequestDateDateBox.Binding.WriteColumnName = "FromDateTime"
-        Me.RequestDateDateBox.Caption = New SharedLibrary.DualStrings("من تاريخ", "From Date")
-        Me.RequestDateDateBox.GridHosting.HostGrid = Me.DataGrid1
-        Me.RequestDateDateBox.Location = New System.Drawing.Point(0, 40)
-        Me.RequestDateDateBox.Name = "RequestDateDateBox"
-        Me.RequestDateDateBox.Size = New System.Drawing.Size(80, 20)
-        Me.RequestDateDateBox.TabIndex = 2
+        Me.FromDateDateBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FromDateDateBox.Binding.ReadColumnName = "rstdpsFromDateTime"
+        Me.FromDateDateBox.Binding.WriteColumnName = "FromDateTime"
+        Me.FromDateDateBox.Caption = New SharedLibrary.DualStrings("من تاريخ", "From Date")
+        Me.FromDateDateBox.GridHosting.HostGrid = Me.SectionsGrid
+        Me.FromDateDateBox.Location = New System.Drawing.Point(0, 40)
+        Me.FromDateDateBox.Name = "FromDateDateBox"
+        Me.FromDateDateBox.Size = New System.Drawing.Size(80, 20)
+        Me.FromDateDateBox.TabIndex = 2
         '
-        'StartDateBox
+        'ToDateDateBox
         '
-        Me.StartDateBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.StartDateBox.Binding.ReadColumnName = "rstdpsToDateTime"
-        Me.StartDateBox.Binding.WriteColumnName = "ToDateTime"
-        Me.StartDateBox.Caption = New SharedLibrary.DualStrings("إلى تاريخ", "To Date")
-        Me.StartDateBox.GridHosting.HostGrid = Me.DataGrid1
-        Me.StartDateBox.Location = New System.Drawing.Point(0, 60)
-        Me.StartDateBox.Name = "StartDateBox"
-        Me.StartDateBox.Size = New System.Drawing.Size(80, 20)
-        Me.StartDateBox.TabIndex = 3
+        Me.ToDateDateBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ToDateDateBox.Binding.ReadColumnName = "rstdpsToDateTime"
+        Me.ToDateDateBox.Binding.WriteColumnName = "ToDateTime"
+        Me.ToDateDateBox.Caption = New SharedLibrary.DualStrings("إلى تاريخ", "To Date")
+        Me.ToDateDateBox.GridHosting.HostGrid = Me.SectionsGrid
+        Me.ToDateDateBox.Location = New System.Drawing.Point(0, 60)
+        Me.ToDateDateBox.Name = "ToDateDateBox"
+        Me.ToDateDateBox.Size = New System.Drawing.Size(80, 20)
+        Me.ToDateDateBox.TabIndex = 3
         '
-        'MnCheckBox1
+        'SectionStopCheckBox
         '
-        Me.MnCheckBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MnCheckBox1.Binding.ReadColumnName = "rstdpsisStop"
-        Me.MnCheckBox1.Binding.WriteColumnName = "isStop"
-        Me.MnCheckBox1.Caption = New SharedLibrary.DualStrings("معطل", "Stop")
-        Me.MnCheckBox1.GridHosting.HostGrid = Me.DataGrid1
-        Me.MnCheckBox1.Location = New System.Drawing.Point(0, 80)
-        Me.MnCheckBox1.Name = "MnCheckBox1"
-        Me.MnCheckBox1.Size = New System.Drawing.Size(56, 16)
-        Me.MnCheckBox1.TabIndex = 4
-        Me.MnCheckBox1.Value = False
+        Me.SectionStopCheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.SectionStopCheckBox.Binding.ReadColumnName = "rstdpsisStop"
+        Me.SectionStopCheckBox.Binding.WriteColumnName = "isStop"
+        Me.SectionStopCheckBox.Caption = New SharedLibrary.DualStrings("معطل", "Stop")
+        Me.SectionStopCheckBox.GridHosting.HostGrid = Me.SectionsGrid
+        Me.SectionStopCheckBox.Location = New System.Drawing.Point(0, 80)
+        Me.SectionStopCheckBox.Name = "SectionStopCheckBox"
+        Me.SectionStopCheckBox.Size = New System.Drawing.Size(56, 16)
+        Me.SectionStopCheckBox.TabIndex = 4
+        Me.SectionStopCheckBox.Value = False
         '
-        'MnTextBox4
+        'SectionRemarksTextBox
         '
-        Me.MnTextBox4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MnTextBox4.Binding.ReadColumnName = "rstdpsRemarks"
-        Me.MnTextBox4.Binding.WriteColumnName = "Remarks"
-        Me.MnTextBox4.Caption = New SharedLibrary.DualStrings("ملاحظات", "Remarks")
-        Me.MnTextBox4.GridHosting.HostGrid = Me.DataGrid1
-        Me.MnTextBox4.Location = New System.Drawing.Point(0, 100)
-        Me.MnTextBox4.Name = "MnTextBox4"
-        Me.MnTextBox4.Size = New System.Drawing.Size(135, 20)
-        Me.MnTextBox4.TabIndex = 5
+        Me.SectionRemarksTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.SectionRemarksTextBox.Binding.ReadColumnName = "rstdpsRemarks"
+        Me.SectionRemarksTextBox.Binding.WriteColumnName = "Remarks"
+        Me.SectionRemarksTextBox.Caption = New SharedLibrary.DualStrings("ملاحظات", "Remarks")
+        Me.SectionRemarksTextBox.GridHosting.HostGrid = Me.SectionsGrid
+        Me.SectionRemarksTextBox.Location = New System.Drawing.Point(0, 100)
+        Me.SectionRemarksTextBox.Name = "SectionRemarksTextBox"
+        Me.SectionRemarksTextBox.Size = New System.Drawing.Size(135, 20)
+        Me.SectionRemarksTextBox.TabIndex = 5
         '
         'GroupBox1
         '
@@ -409,10 +409,10 @@
         Me.ClientSize = New System.Drawing.Size(472, 377)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.DeviceProfileDataBinder)
-        Me.Controls.Add(Me.CheckBox1)
-        Me.Controls.Add(Me.DataGrid1)
-        Me.Controls.Add(Me.MnTextBox2)
-        Me.Controls.Add(Me.MnTextBox1)
+        Me.Controls.Add(Me.StopCheckBox)
+        Me.Controls.Add(Me.SectionsGrid)
+        Me.Controls.Add(Me.PasswordTextBox)
+        Me.Controls.Add(Me.ImeiTextBox)
         Me.Controls.Add(Me.RemarksTextBox)
         Me.Controls.Add(Me.RemarksControlLabel)
         Me.Controls.Add(Me.LatinNameControlLabel)
@@ -421,8 +421,8 @@
         Me.Controls.Add(Me.CodeControlLabel)
         Me.Controls.Add(Me.NameControlLabel)
         Me.Controls.Add(Me.NameTextBox)
-        Me.Controls.Add(Me.MnControlLabel4)
-        Me.Controls.Add(Me.MnControlLabel3)
+        Me.Controls.Add(Me.ImeiControlLabel)
+        Me.Controls.Add(Me.PasswordControlLabel)
         Me.Font = New System.Drawing.Font("Tahoma", 8.0!)
         Me.MinimumSize = New System.Drawing.Size(488, 416)
         Me.Name = "RSTDeviceProfileForm"
@@ -430,9 +430,9 @@
         CType(Me.DeviceProfileDataBinder, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboUserName, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.cboPOSType, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGrid1.GridBinder, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DataGrid1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.DataGrid1.ResumeLayout(False)
+        CType(Me.SectionsGrid.GridBinder, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SectionsGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SectionsGrid.ResumeLayout(False)
         CType(Me.SectionsComboBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
         Me.ResumeLayout(False)

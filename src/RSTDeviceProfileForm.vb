@@ -16,7 +16,7 @@ Public Class RSTDeviceProfileForm
     ''' Sets the order and width of the generated section-grid columns. Any column not named below
     ''' keeps the grid's default order and width.
     ''' </summary>
-    Private Sub MnDataGrid1_PreparingGeneratedColumnStyles(ByVal sender As Object, ByVal e As SharedLibrary.SLDataGrid.DefaultColumnSettingsCollection) Handles DataGrid1.PreparingGeneratedColumnStyles
+    Private Sub SectionsGrid_PreparingGeneratedColumnStyles(ByVal sender As Object, ByVal e As SharedLibrary.SLDataGrid.DefaultColumnSettingsCollection) Handles SectionsGrid.PreparingGeneratedColumnStyles
         Dim its As SLDataGrid.DefaultColumnSettings
         Dim key As String
 

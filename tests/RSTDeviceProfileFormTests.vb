@@ -19,10 +19,10 @@ Public Class RSTDeviceProfileFormTests
             bar.MoveTo(-1)
             form.CodeTextBox.Text = code
             form.NameTextBox.Text = "جهاز الصالة"
-            form.MnTextBox2.Text = "secret"
+            form.PasswordTextBox.Text = "secret"
             form.cboUserName.Value = 2
             form.cboPOSType.Value = 2
-            Dim section As DataGridViewRow = form.DataGrid1.Rows(form.DataGrid1.Rows.Add())
+            Dim section As DataGridViewRow = form.SectionsGrid.Rows(form.SectionsGrid.Rows.Add())
             section.Cells("rstdpsSection_ID_value").Value = "المطعم الرئيسي - الصالة"
             section.Cells("rstdpsTableNumbers").Value = "1,2"
             section.Cells("rstdpsFromDateTime").Value = "12/1/2026"
@@ -31,8 +31,8 @@ Public Class RSTDeviceProfileFormTests
         Using form As New RSTDeviceProfileForm()
             Dim bar As MNDataBinder = Binder(form)
             bar.MoveTo(bar.Table.Rows.Count - 1)
-            Assert.Equal({code, "جهاز الصالة", "secret", "salem", "توصيل"}, {form.CodeTextBox.Text, form.NameTextBox.Text, form.MnTextBox2.Text, form.cboUserName.Text, form.cboPOSType.Text})
-            Assert.Equal({"المطعم الرئيسي - الصالة", "1,2"}, {form.DataGrid1.Rows(0).Cells("rstdpsSection_ID_value").Value, form.DataGrid1.Rows(0).Cells("rstdpsTableNumbers").Value})
+            Assert.Equal({code, "جهاز الصالة", "secret", "salem", "توصيل"}, {form.CodeTextBox.Text, form.NameTextBox.Text, form.PasswordTextBox.Text, form.cboUserName.Text, form.cboPOSType.Text})
+            Assert.Equal({"المطعم الرئيسي - الصالة", "1,2"}, {form.SectionsGrid.Rows(0).Cells("rstdpsSection_ID_value").Value, form.SectionsGrid.Rows(0).Cells("rstdpsTableNumbers").Value})
             Assert.Equal(1, Count("SELECT COUNT(*) FROM rstDeviceProfileSection s JOIN rstDeviceProfile p ON p.ID = s.rstDeviceProfile_id WHERE p.Code = ? AND p.Password = 'secret' AND s.Section_ID = 1 AND s.FromDateTime = '2026-12-01'", code))
         End Using
     End Sub
@@ -52,7 +52,7 @@ Public Class RSTDeviceProfileFormTests
     <Fact()> Public Sub OrdersTheSectionColumnsAndHidesRowOrder()
         Using form As New RSTDeviceProfileForm()
             Binder(form)
-            Dim columns As DataGridViewColumnCollection = form.DataGrid1.Columns
+            Dim columns As DataGridViewColumnCollection = form.SectionsGrid.Columns
             Assert.Equal({0, 130}, {columns("rstdpsSection_ID_value").DisplayIndex, columns("rstdpsSection_ID_value").Width})
             Assert.False(columns("rstdpsRowOrder").Visible)
         End Using
@@ -65,7 +65,7 @@ Public Class RSTDeviceProfileFormTests
         Using form As New RSTDeviceProfileForm()
             Dim bar As MNDataBinder = Binder(form)
             bar.MoveTo(bar.Table.Rows.Count - 1)
-            Assert.Equal(1, DirectCast(form.DataGrid1.DataSource, DataTable).Rows.Count)
+            Assert.Equal(1, DirectCast(form.SectionsGrid.DataSource, DataTable).Rows.Count)
             bar.Delete()
         End Using
         Assert.Equal(0, Count("SELECT COUNT(*) FROM rstDeviceProfile WHERE ID = ?", id) + Count("SELECT COUNT(*) FROM rstDeviceProfileSection WHERE rstDeviceProfile_id = ?", id))
