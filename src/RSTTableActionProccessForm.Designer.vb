@@ -19,59 +19,59 @@ Partial Class RSTTableActionProccessForm
         Me.FromCodeTextBox = New MNCommonLibrary.MNTextBox()
         Me.CodeControlLabel = New MNCommonLibrary.MNControlLabel()
         Me.ToCodeTextBox = New MNCommonLibrary.MNTextBox()
-        Me.MnControlLabel1 = New MNCommonLibrary.MNControlLabel()
+        Me.lblToCode = New MNCommonLibrary.MNControlLabel()
         Me.FromEditDateDateBox = New MNCommonLibrary.MNDateBox()
-        Me.MnControlLabel6 = New MNCommonLibrary.MNControlLabel()
+        Me.lblFromEditDate = New MNCommonLibrary.MNControlLabel()
         Me.ToEditDateDateBox = New MNCommonLibrary.MNDateBox()
-        Me.MnControlLabel2 = New MNCommonLibrary.MNControlLabel()
+        Me.lblToEditDate = New MNCommonLibrary.MNControlLabel()
         Me.FromEditTimeTimeBox = New MNCommonLibrary.MNTimeBox()
-        Me.lblTimeStart = New MNCommonLibrary.MNControlLabel()
+        Me.lblFromEditTime = New MNCommonLibrary.MNControlLabel()
         Me.ToEditTimeTimeBox = New MNCommonLibrary.MNTimeBox()
-        Me.MnControlLabel3 = New MNCommonLibrary.MNControlLabel()
+        Me.lblToEditTime = New MNCommonLibrary.MNControlLabel()
         Me.TableLookup = New MNRestaurant.RSTAllTablesLookup()
-        Me.Label1 = New MNCommonLibrary.MNControlLabel()
+        Me.lblTable = New MNCommonLibrary.MNControlLabel()
         Me.ColorComboBox = New MNCommonLibrary.MNColorComboBox()
-        Me.Label2 = New MNCommonLibrary.MNControlLabel()
+        Me.lblColor = New MNCommonLibrary.MNControlLabel()
         Me.FromActionDateDateBox = New MNCommonLibrary.MNDateBox()
-        Me.MnControlLabel7 = New MNCommonLibrary.MNControlLabel()
+        Me.lblFromActionDate = New MNCommonLibrary.MNControlLabel()
         Me.FromActionTimeTimeBox = New MNCommonLibrary.MNTimeBox()
-        Me.lblTimeEnd = New MNCommonLibrary.MNControlLabel()
+        Me.lblFromActionTime = New MNCommonLibrary.MNControlLabel()
         Me.FromDurationTimeBox = New MNCommonLibrary.MNTimeBox()
-        Me.MnControlLabel4 = New MNCommonLibrary.MNControlLabel()
+        Me.lblFromDuration = New MNCommonLibrary.MNControlLabel()
         Me.ToActionDateDateBox = New MNCommonLibrary.MNDateBox()
-        Me.MnControlLabel5 = New MNCommonLibrary.MNControlLabel()
+        Me.lblToActionDate = New MNCommonLibrary.MNControlLabel()
         Me.ToActionTimeTimeBox = New MNCommonLibrary.MNTimeBox()
-        Me.MnControlLabel8 = New MNCommonLibrary.MNControlLabel()
+        Me.lblToActionTime = New MNCommonLibrary.MNControlLabel()
         Me.ToDurationTimeBox = New MNCommonLibrary.MNTimeBox()
-        Me.MnControlLabel9 = New MNCommonLibrary.MNControlLabel()
+        Me.lblToDuration = New MNCommonLibrary.MNControlLabel()
         Me.clSeLevels = New MNCommonLibrary.MNSecurityLevelCheckedListBox()
         Me.lblSeLevels = New MNCommonLibrary.MNControlLabel()
         Me.txtAddress = New MNCommonLibrary.MNTextBox()
         Me.lblAddress = New MNCommonLibrary.MNControlLabel()
         Me.ActionTypeCheckedListBox = New MNRestaurant.RSTTableActionTypeCheckListBox()
-        Me.MnControlLabel11 = New MNCommonLibrary.MNControlLabel()
+        Me.lblActionTypes = New MNCommonLibrary.MNControlLabel()
         Me.btnView = New MNCommonLibrary.MNButton()
         Me.btnPrint = New MNCommonLibrary.MNButton()
         Me.btnColumns = New MNCommonLibrary.MNButton()
         Me.btnClose = New MNCommonLibrary.MNActionButton()
-        Me.MnDataGrid1 = New MNCommonLibrary.MNDataGrid()
-        Me.RstAllTablesLookup1 = New MNRestaurant.RSTAllTablesLookup()
+        Me.ActionsGrid = New MNCommonLibrary.MNDataGrid()
+        Me.dgTableLookup = New MNRestaurant.RSTAllTablesLookup()
         Me.dgActionTypeComboBox = New MNRestaurant.RSTTableActionTypeComboBox()
-        Me.MnTimeBox1 = New MNCommonLibrary.MNTimeBox()
-        Me.MnTimeBox2 = New MNCommonLibrary.MNTimeBox()
+        Me.DGEditTime = New MNCommonLibrary.MNTimeBox()
+        Me.DGActionTime = New MNCommonLibrary.MNTimeBox()
         Me.DGDuration = New MNCommonLibrary.MNTimeBox()
-        Me.pbxCourseSeLevel = New MNCommonLibrary.MNDataGridPictureBox()
+        Me.pbxSeLevel = New MNCommonLibrary.MNDataGridPictureBox()
         Me.imcSeLevels = New MNCommonLibrary.MNImageContainer()
         Me.cmActions = New MNCommonLibrary.MNContextMenu()
         Me.mnuOpenAction = New MNCommonLibrary.MNMenuItem()
         Me.SuspendLayout()
-        Me.GroupBox1.Controls.AddRange(New System.Windows.Forms.Control() {Me.FromCodeTextBox, Me.CodeControlLabel, Me.ToCodeTextBox, Me.MnControlLabel1, Me.FromEditDateDateBox, Me.MnControlLabel6, Me.ToEditDateDateBox, Me.MnControlLabel2, Me.FromEditTimeTimeBox, Me.lblTimeStart, Me.ToEditTimeTimeBox, Me.MnControlLabel3})
+        Me.GroupBox1.Controls.AddRange(New System.Windows.Forms.Control() {Me.FromCodeTextBox, Me.CodeControlLabel, Me.ToCodeTextBox, Me.lblToCode, Me.FromEditDateDateBox, Me.lblFromEditDate, Me.ToEditDateDateBox, Me.lblToEditDate, Me.FromEditTimeTimeBox, Me.lblFromEditTime, Me.ToEditTimeTimeBox, Me.lblToEditTime})
         Me.GroupBox1.Location = New System.Drawing.Point(8, 8)
         Me.GroupBox1.Size = New System.Drawing.Size(336, 168)
-        Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.FromActionDateDateBox, Me.MnControlLabel7, Me.FromActionTimeTimeBox, Me.lblTimeEnd, Me.FromDurationTimeBox, Me.MnControlLabel4, Me.ToActionDateDateBox, Me.MnControlLabel5, Me.ToActionTimeTimeBox, Me.MnControlLabel8, Me.ToDurationTimeBox, Me.MnControlLabel9})
+        Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.FromActionDateDateBox, Me.lblFromActionDate, Me.FromActionTimeTimeBox, Me.lblFromActionTime, Me.FromDurationTimeBox, Me.lblFromDuration, Me.ToActionDateDateBox, Me.lblToActionDate, Me.ToActionTimeTimeBox, Me.lblToActionTime, Me.ToDurationTimeBox, Me.lblToDuration})
         Me.GroupBox3.Location = New System.Drawing.Point(348, 8)
         Me.GroupBox3.Size = New System.Drawing.Size(336, 168)
-        Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.TableLookup, Me.Label1, Me.ColorComboBox, Me.Label2, Me.ActionTypeCheckedListBox, Me.MnControlLabel11})
+        Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.TableLookup, Me.lblTable, Me.ColorComboBox, Me.lblColor, Me.ActionTypeCheckedListBox, Me.lblActionTypes})
         Me.GroupBox2.Location = New System.Drawing.Point(8, 180)
         Me.GroupBox2.Size = New System.Drawing.Size(336, 136)
         Me.GroupBox4.Controls.AddRange(New System.Windows.Forms.Control() {Me.clSeLevels, Me.lblSeLevels, Me.txtAddress, Me.lblAddress})
@@ -82,57 +82,57 @@ Partial Class RSTTableActionProccessForm
         Me.CodeControlLabel.Control = Me.FromCodeTextBox
         Me.CodeControlLabel.Location = New System.Drawing.Point(216, 19)
         Me.ToCodeTextBox.Location = New System.Drawing.Point(8, 40)
-        Me.MnControlLabel1.Caption = New SharedLibrary.DualStrings("إلى الرمز:", "To Code:")
-        Me.MnControlLabel1.Control = Me.ToCodeTextBox
-        Me.MnControlLabel1.Location = New System.Drawing.Point(216, 43)
+        Me.lblToCode.Caption = New SharedLibrary.DualStrings("إلى الرمز:", "To Code:")
+        Me.lblToCode.Control = Me.ToCodeTextBox
+        Me.lblToCode.Location = New System.Drawing.Point(216, 43)
         Me.FromEditDateDateBox.Location = New System.Drawing.Point(8, 64)
-        Me.MnControlLabel6.Caption = New SharedLibrary.DualStrings("من تاريخ التعديل:", "From Edit Date:")
-        Me.MnControlLabel6.Control = Me.FromEditDateDateBox
-        Me.MnControlLabel6.Location = New System.Drawing.Point(216, 67)
+        Me.lblFromEditDate.Caption = New SharedLibrary.DualStrings("من تاريخ التعديل:", "From Edit Date:")
+        Me.lblFromEditDate.Control = Me.FromEditDateDateBox
+        Me.lblFromEditDate.Location = New System.Drawing.Point(216, 67)
         Me.ToEditDateDateBox.Location = New System.Drawing.Point(8, 88)
-        Me.MnControlLabel2.Caption = New SharedLibrary.DualStrings("إلى تاريخ التعديل:", "To Edit Date:")
-        Me.MnControlLabel2.Control = Me.ToEditDateDateBox
-        Me.MnControlLabel2.Location = New System.Drawing.Point(216, 91)
+        Me.lblToEditDate.Caption = New SharedLibrary.DualStrings("إلى تاريخ التعديل:", "To Edit Date:")
+        Me.lblToEditDate.Control = Me.ToEditDateDateBox
+        Me.lblToEditDate.Location = New System.Drawing.Point(216, 91)
         Me.FromEditTimeTimeBox.Location = New System.Drawing.Point(8, 112)
-        Me.lblTimeStart.Caption = New SharedLibrary.DualStrings("من وقت التعديل:", "From Edit Time:")
-        Me.lblTimeStart.Control = Me.FromEditTimeTimeBox
-        Me.lblTimeStart.Location = New System.Drawing.Point(216, 115)
+        Me.lblFromEditTime.Caption = New SharedLibrary.DualStrings("من وقت التعديل:", "From Edit Time:")
+        Me.lblFromEditTime.Control = Me.FromEditTimeTimeBox
+        Me.lblFromEditTime.Location = New System.Drawing.Point(216, 115)
         Me.ToEditTimeTimeBox.Location = New System.Drawing.Point(8, 136)
-        Me.MnControlLabel3.Caption = New SharedLibrary.DualStrings("إلى وقت التعديل:", "To Edit Time:")
-        Me.MnControlLabel3.Control = Me.ToEditTimeTimeBox
-        Me.MnControlLabel3.Location = New System.Drawing.Point(216, 139)
+        Me.lblToEditTime.Caption = New SharedLibrary.DualStrings("إلى وقت التعديل:", "To Edit Time:")
+        Me.lblToEditTime.Control = Me.ToEditTimeTimeBox
+        Me.lblToEditTime.Location = New System.Drawing.Point(216, 139)
         Me.TableLookup.Location = New System.Drawing.Point(8, 16)
-        Me.Label1.Caption = New SharedLibrary.DualStrings("الطاولة:", "Table:")
-        Me.Label1.Control = Me.TableLookup
-        Me.Label1.Location = New System.Drawing.Point(216, 19)
+        Me.lblTable.Caption = New SharedLibrary.DualStrings("الطاولة:", "Table:")
+        Me.lblTable.Control = Me.TableLookup
+        Me.lblTable.Location = New System.Drawing.Point(216, 19)
         Me.ColorComboBox.Location = New System.Drawing.Point(8, 40)
-        Me.Label2.Caption = New SharedLibrary.DualStrings("اللون:", "Color:")
-        Me.Label2.Control = Me.ColorComboBox
-        Me.Label2.Location = New System.Drawing.Point(216, 43)
+        Me.lblColor.Caption = New SharedLibrary.DualStrings("اللون:", "Color:")
+        Me.lblColor.Control = Me.ColorComboBox
+        Me.lblColor.Location = New System.Drawing.Point(216, 43)
         Me.FromActionDateDateBox.Location = New System.Drawing.Point(8, 16)
-        Me.MnControlLabel7.Caption = New SharedLibrary.DualStrings("من تاريخ الحركة:", "From Action Date:")
-        Me.MnControlLabel7.Control = Me.FromActionDateDateBox
-        Me.MnControlLabel7.Location = New System.Drawing.Point(216, 19)
+        Me.lblFromActionDate.Caption = New SharedLibrary.DualStrings("من تاريخ الحركة:", "From Action Date:")
+        Me.lblFromActionDate.Control = Me.FromActionDateDateBox
+        Me.lblFromActionDate.Location = New System.Drawing.Point(216, 19)
         Me.FromActionTimeTimeBox.Location = New System.Drawing.Point(8, 64)
-        Me.lblTimeEnd.Caption = New SharedLibrary.DualStrings("من وقت الحركة:", "From Action Time:")
-        Me.lblTimeEnd.Control = Me.FromActionTimeTimeBox
-        Me.lblTimeEnd.Location = New System.Drawing.Point(216, 67)
+        Me.lblFromActionTime.Caption = New SharedLibrary.DualStrings("من وقت الحركة:", "From Action Time:")
+        Me.lblFromActionTime.Control = Me.FromActionTimeTimeBox
+        Me.lblFromActionTime.Location = New System.Drawing.Point(216, 67)
         Me.FromDurationTimeBox.Location = New System.Drawing.Point(8, 112)
-        Me.MnControlLabel4.Caption = New SharedLibrary.DualStrings("من المدة:", "From Duration:")
-        Me.MnControlLabel4.Control = Me.FromDurationTimeBox
-        Me.MnControlLabel4.Location = New System.Drawing.Point(216, 115)
+        Me.lblFromDuration.Caption = New SharedLibrary.DualStrings("من المدة:", "From Duration:")
+        Me.lblFromDuration.Control = Me.FromDurationTimeBox
+        Me.lblFromDuration.Location = New System.Drawing.Point(216, 115)
         Me.ToActionDateDateBox.Location = New System.Drawing.Point(8, 40)
-        Me.MnControlLabel5.Caption = New SharedLibrary.DualStrings("إلى تاريخ الحركة:", "To Action Date:")
-        Me.MnControlLabel5.Control = Me.ToActionDateDateBox
-        Me.MnControlLabel5.Location = New System.Drawing.Point(216, 43)
+        Me.lblToActionDate.Caption = New SharedLibrary.DualStrings("إلى تاريخ الحركة:", "To Action Date:")
+        Me.lblToActionDate.Control = Me.ToActionDateDateBox
+        Me.lblToActionDate.Location = New System.Drawing.Point(216, 43)
         Me.ToActionTimeTimeBox.Location = New System.Drawing.Point(8, 88)
-        Me.MnControlLabel8.Caption = New SharedLibrary.DualStrings("إلى وقت الحركة:", "To Action Time:")
-        Me.MnControlLabel8.Control = Me.ToActionTimeTimeBox
-        Me.MnControlLabel8.Location = New System.Drawing.Point(216, 91)
+        Me.lblToActionTime.Caption = New SharedLibrary.DualStrings("إلى وقت الحركة:", "To Action Time:")
+        Me.lblToActionTime.Control = Me.ToActionTimeTimeBox
+        Me.lblToActionTime.Location = New System.Drawing.Point(216, 91)
         Me.ToDurationTimeBox.Location = New System.Drawing.Point(8, 136)
-        Me.MnControlLabel9.Caption = New SharedLibrary.DualStrings("إلى المدة:", "To Duration:")
-        Me.MnControlLabel9.Control = Me.ToDurationTimeBox
-        Me.MnControlLabel9.Location = New System.Drawing.Point(216, 139)
+        Me.lblToDuration.Caption = New SharedLibrary.DualStrings("إلى المدة:", "To Duration:")
+        Me.lblToDuration.Control = Me.ToDurationTimeBox
+        Me.lblToDuration.Location = New System.Drawing.Point(216, 139)
         Me.clSeLevels.Location = New System.Drawing.Point(8, 16)
         Me.clSeLevels.Size = New System.Drawing.Size(200, 64)
         Me.lblSeLevels.Caption = New SharedLibrary.DualStrings("مستويات الأمان:", "Security Levels:")
@@ -144,9 +144,9 @@ Partial Class RSTTableActionProccessForm
         Me.lblAddress.Location = New System.Drawing.Point(216, 91)
         Me.ActionTypeCheckedListBox.Location = New System.Drawing.Point(8, 64)
         Me.ActionTypeCheckedListBox.Size = New System.Drawing.Size(200, 64)
-        Me.MnControlLabel11.Caption = New SharedLibrary.DualStrings("أنواع الحركات:", "Action Types:")
-        Me.MnControlLabel11.Control = Me.ActionTypeCheckedListBox
-        Me.MnControlLabel11.Location = New System.Drawing.Point(216, 67)
+        Me.lblActionTypes.Caption = New SharedLibrary.DualStrings("أنواع الحركات:", "Action Types:")
+        Me.lblActionTypes.Control = Me.ActionTypeCheckedListBox
+        Me.lblActionTypes.Location = New System.Drawing.Point(216, 67)
         Me.btnView.Caption = New SharedLibrary.DualStrings("عرض", "View")
         Me.btnView.Location = New System.Drawing.Point(8, 324)
         Me.btnPrint.Caption = New SharedLibrary.DualStrings("طباعة", "Print")
@@ -155,35 +155,35 @@ Partial Class RSTTableActionProccessForm
         Me.btnColumns.Location = New System.Drawing.Point(168, 324)
         Me.btnClose.Caption = New SharedLibrary.DualStrings("إغلاق", "Close")
         Me.btnClose.Location = New System.Drawing.Point(600, 324)
-        Me.MnDataGrid1.AllowUserToAddRows = False
-        Me.MnDataGrid1.ContextMenu = Me.cmActions
-        Me.MnDataGrid1.Location = New System.Drawing.Point(8, 356)
-        Me.MnDataGrid1.ReadOnly = True
-        Me.MnDataGrid1.Size = New System.Drawing.Size(676, 200)
-        Me.RstAllTablesLookup1.Binding.ReadColumnName = "rsttaTable_ID"
-        Me.RstAllTablesLookup1.Caption = New SharedLibrary.DualStrings("الطاولة", "Table")
-        Me.RstAllTablesLookup1.GridHosting.HostGrid = Me.MnDataGrid1
+        Me.ActionsGrid.AllowUserToAddRows = False
+        Me.ActionsGrid.ContextMenu = Me.cmActions
+        Me.ActionsGrid.Location = New System.Drawing.Point(8, 356)
+        Me.ActionsGrid.ReadOnly = True
+        Me.ActionsGrid.Size = New System.Drawing.Size(676, 200)
+        Me.dgTableLookup.Binding.ReadColumnName = "rsttaTable_ID"
+        Me.dgTableLookup.Caption = New SharedLibrary.DualStrings("الطاولة", "Table")
+        Me.dgTableLookup.GridHosting.HostGrid = Me.ActionsGrid
         Me.dgActionTypeComboBox.Binding.ReadColumnName = "rsttaTableActionType_ID"
         Me.dgActionTypeComboBox.Caption = New SharedLibrary.DualStrings("نوع الحركة", "Action Type")
-        Me.dgActionTypeComboBox.GridHosting.HostGrid = Me.MnDataGrid1
-        Me.MnTimeBox1.Binding.ReadColumnName = "rsttaEditTime"
-        Me.MnTimeBox1.Caption = New SharedLibrary.DualStrings("وقت التعديل", "Edit Time")
-        Me.MnTimeBox1.GridHosting.HostGrid = Me.MnDataGrid1
-        Me.MnTimeBox2.Binding.ReadColumnName = "rsttaActionTime"
-        Me.MnTimeBox2.Caption = New SharedLibrary.DualStrings("وقت الحركة", "Action Time")
-        Me.MnTimeBox2.GridHosting.HostGrid = Me.MnDataGrid1
+        Me.dgActionTypeComboBox.GridHosting.HostGrid = Me.ActionsGrid
+        Me.DGEditTime.Binding.ReadColumnName = "rsttaEditTime"
+        Me.DGEditTime.Caption = New SharedLibrary.DualStrings("وقت التعديل", "Edit Time")
+        Me.DGEditTime.GridHosting.HostGrid = Me.ActionsGrid
+        Me.DGActionTime.Binding.ReadColumnName = "rsttaActionTime"
+        Me.DGActionTime.Caption = New SharedLibrary.DualStrings("وقت الحركة", "Action Time")
+        Me.DGActionTime.GridHosting.HostGrid = Me.ActionsGrid
         Me.DGDuration.Binding.ReadColumnName = "rsttaDuration"
         Me.DGDuration.Caption = New SharedLibrary.DualStrings("المدة", "Duration")
-        Me.DGDuration.GridHosting.HostGrid = Me.MnDataGrid1
-        Me.pbxCourseSeLevel.Binding.ReadColumnName = "rsttaSeLevels_ID"
-        Me.pbxCourseSeLevel.Caption = New SharedLibrary.DualStrings("المستوى", "Level")
-        Me.pbxCourseSeLevel.GridHosting.HostGrid = Me.MnDataGrid1
-        Me.pbxCourseSeLevel.ImageContainer = Me.imcSeLevels
+        Me.DGDuration.GridHosting.HostGrid = Me.ActionsGrid
+        Me.pbxSeLevel.Binding.ReadColumnName = "rsttaSeLevels_ID"
+        Me.pbxSeLevel.Caption = New SharedLibrary.DualStrings("المستوى", "Level")
+        Me.pbxSeLevel.GridHosting.HostGrid = Me.ActionsGrid
+        Me.pbxSeLevel.ImageContainer = Me.imcSeLevels
         Me.cmActions.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOpenAction})
         Me.mnuOpenAction.Caption = New SharedLibrary.DualStrings("فتح الحركة", "Open Action")
         Me.Caption = New SharedLibrary.DualStrings("حركات الطاولات", "Table Actions")
         Me.ClientSize = New System.Drawing.Size(692, 564)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.GroupBox1, Me.GroupBox3, Me.GroupBox2, Me.GroupBox4, Me.btnView, Me.btnPrint, Me.btnColumns, Me.btnClose, Me.MnDataGrid1})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.GroupBox1, Me.GroupBox3, Me.GroupBox2, Me.GroupBox4, Me.btnView, Me.btnPrint, Me.btnColumns, Me.btnClose, Me.ActionsGrid})
         Me.Name = "RSTTableActionProccessForm"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.ResumeLayout(False)
@@ -193,7 +193,7 @@ Partial Class RSTTableActionProccessForm
 
     Friend WithEvents imcSeLevels As MNCommonLibrary.MNImageContainer
     Friend WithEvents DGDuration As MNCommonLibrary.MNTimeBox
-    Friend WithEvents MnTimeBox1 As MNCommonLibrary.MNTimeBox
-    Friend WithEvents MnTimeBox2 As MNCommonLibrary.MNTimeBox
+    Friend WithEvents DGEditTime As MNCommonLibrary.MNTimeBox
+    Friend WithEvents DGActionTime As MNCommonLibrary.MNTimeBox
     Friend WithEvents cmActions As MNCommonLibrary.MNContextMenu
 End Class

@@ -34,25 +34,25 @@ Partial Public Class RSTTableActionProccessForm
 #Region "Event Handlers"
     ''' <summary>
     ''' Runs cQueryStatment with the seventeen filter values in the procedure's order, DBNull for an
-    ''' empty field, and shows the actions in MnDataGrid1.
+    ''' empty field, and shows the actions in ActionsGrid.
     ''' </summary>
     Private Sub btnView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnView.Click
-        MnDataGrid1.DataSource = GetTable(GetCommand(cQueryStatment, FromCodeTextBox.Value, ToCodeTextBox.Value, _
+        ActionsGrid.DataSource = GetTable(GetCommand(cQueryStatment, FromCodeTextBox.Value, ToCodeTextBox.Value, _
             FromEditDateDateBox.Value, ToEditDateDateBox.Value, FromEditTimeTimeBox.Value, ToEditTimeTimeBox.Value, _
             TableLookup.Value, ActionTypeCheckedListBox.Value, ColorComboBox.Value, FromActionDateDateBox.Value, _
             ToActionDateDateBox.Value, FromActionTimeTimeBox.Value, ToActionTimeTimeBox.Value, _
             FromDurationTimeBox.Value, ToDurationTimeBox.Value, clSeLevels.Value, txtAddress.Value))
     End Sub
 
-    ''' <summary>Prints the rows shown in MnDataGrid1, headed by the screen's caption and footed by the date.</summary>
+    ''' <summary>Prints the rows shown in ActionsGrid, headed by the screen's caption and footed by the date.</summary>
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         gReportHeader = New ReportHeader(Text)
         gReportFooter = New Footer(Date.Now.ToString())
-        GridReport.Print(MnDataGrid1, gReportHeader, gReportFooter)
+        GridReport.Print(ActionsGrid, gReportHeader, gReportFooter)
     End Sub
 
     Private Sub btnColumns_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnColumns.Click
-        MnDataGrid1.ShowColumnsDialog()
+        ActionsGrid.ShowColumnsDialog()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -61,9 +61,9 @@ Partial Public Class RSTTableActionProccessForm
 
     ''' <summary>Shows the selected action, column by column; does nothing when no row is selected.</summary>
     Private Sub mnuOpenAction_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim row As DataGridViewRow = MnDataGrid1.CurrentRow
+        Dim row As DataGridViewRow = ActionsGrid.CurrentRow
         If row Is Nothing Then Return
-        MessageBox.Show(String.Join(vbCrLf, From column In MnDataGrid1.Columns.Cast(Of DataGridViewColumn)() _
+        MessageBox.Show(String.Join(vbCrLf, From column In ActionsGrid.Columns.Cast(Of DataGridViewColumn)() _
             Where column.Visible Order By column.DisplayIndex _
             Select column.HeaderText & ": " & CStr(row.Cells(column.Index).FormattedValue)), Text)
     End Sub
@@ -72,7 +72,7 @@ Partial Public Class RSTTableActionProccessForm
     ''' Sets the order and width of the result columns, code first. Any column not named below
     ''' keeps the grid's default order and width.
     ''' </summary>
-    Private Sub MnDataGrid1_PreparingGeneratedColumnStyles(ByVal sender As Object, ByVal e As SharedLibrary.SLDataGrid.DefaultColumnSettingsCollection) Handles MnDataGrid1.PreparingGeneratedColumnStyles
+    Private Sub ActionsGrid_PreparingGeneratedColumnStyles(ByVal sender As Object, ByVal e As SharedLibrary.SLDataGrid.DefaultColumnSettingsCollection) Handles ActionsGrid.PreparingGeneratedColumnStyles
         Dim its As SLDataGrid.DefaultColumnSettings
         Dim key As String
 
@@ -130,40 +130,40 @@ Partial Public Class RSTTableActionProccessForm
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents pbxCourseSeLevel As MNCommonLibrary.MNDataGridPictureBox
+    Friend WithEvents pbxSeLevel As MNCommonLibrary.MNDataGridPictureBox
     Friend WithEvents FromCodeTextBox As MNCommonLibrary.MNTextBox
     Friend WithEvents CodeControlLabel As MNCommonLibrary.MNControlLabel
     Friend WithEvents ToCodeTextBox As MNCommonLibrary.MNTextBox
-    Friend WithEvents MnControlLabel1 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblToCode As MNCommonLibrary.MNControlLabel
     Friend WithEvents FromEditDateDateBox As MNCommonLibrary.MNDateBox
-    Friend WithEvents MnControlLabel6 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblFromEditDate As MNCommonLibrary.MNControlLabel
     Friend WithEvents ToEditDateDateBox As MNCommonLibrary.MNDateBox
-    Friend WithEvents MnControlLabel2 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblToEditDate As MNCommonLibrary.MNControlLabel
     Friend WithEvents FromEditTimeTimeBox As MNCommonLibrary.MNTimeBox
-    Friend WithEvents lblTimeStart As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblFromEditTime As MNCommonLibrary.MNControlLabel
     Friend WithEvents ToEditTimeTimeBox As MNCommonLibrary.MNTimeBox
-    Friend WithEvents MnControlLabel3 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblToEditTime As MNCommonLibrary.MNControlLabel
     Friend WithEvents TableLookup As MNRestaurant.RSTAllTablesLookup
-    Friend WithEvents Label1 As MNCommonLibrary.MNControlLabel
-    Friend WithEvents Label2 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblTable As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblColor As MNCommonLibrary.MNControlLabel
     Friend WithEvents ColorComboBox As MNCommonLibrary.MNColorComboBox
-    Friend WithEvents MnControlLabel7 As MNCommonLibrary.MNControlLabel
-    Friend WithEvents lblTimeEnd As MNCommonLibrary.MNControlLabel
-    Friend WithEvents MnControlLabel4 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblFromActionDate As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblFromActionTime As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblFromDuration As MNCommonLibrary.MNControlLabel
     Friend WithEvents FromActionDateDateBox As MNCommonLibrary.MNDateBox
     Friend WithEvents FromActionTimeTimeBox As MNCommonLibrary.MNTimeBox
     Friend WithEvents FromDurationTimeBox As MNCommonLibrary.MNTimeBox
     Friend WithEvents ToActionDateDateBox As MNCommonLibrary.MNDateBox
-    Friend WithEvents MnControlLabel5 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblToActionDate As MNCommonLibrary.MNControlLabel
     Friend WithEvents ToActionTimeTimeBox As MNCommonLibrary.MNTimeBox
-    Friend WithEvents MnControlLabel8 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblToActionTime As MNCommonLibrary.MNControlLabel
     Friend WithEvents ToDurationTimeBox As MNCommonLibrary.MNTimeBox
-    Friend WithEvents MnControlLabel9 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblToDuration As MNCommonLibrary.MNControlLabel
     Friend WithEvents btnClose As MNCommonLibrary.MNActionButton
     Friend WithEvents btnPrint As MNCommonLibrary.MNButton
     Friend WithEvents btnView As MNCommonLibrary.MNButton
     Friend WithEvents btnColumns As MNCommonLibrary.MNButton
-    Friend WithEvents MnDataGrid1 As MNCommonLibrary.MNDataGrid
+    Friend WithEvents ActionsGrid As MNCommonLibrary.MNDataGrid
     Friend WithEvents clSeLevels As MNCommonLibrary.MNSecurityLevelCheckedListBox
     Friend WithEvents lblSeLevels As MNCommonLibrary.MNControlLabel
     Friend WithEvents GroupBox1 As MNCommonLibrary.MNGroupBox
@@ -172,9 +172,9 @@ Partial Public Class RSTTableActionProccessForm
     Friend WithEvents txtAddress As MNCommonLibrary.MNTextBox
     Friend WithEvents lblAddress As MNCommonLibrary.MNControlLabel
     Friend WithEvents GroupBox4 As MNCommonLibrary.MNGroupBox
-    Friend WithEvents MnControlLabel11 As MNCommonLibrary.MNControlLabel
+    Friend WithEvents lblActionTypes As MNCommonLibrary.MNControlLabel
     Friend WithEvents ActionTypeCheckedListBox As MNRestaurant.RSTTableActionTypeCheckListBox
     Friend WithEvents dgActionTypeComboBox As MNRestaurant.RSTTableActionTypeComboBox
-    Friend WithEvents RstAllTablesLookup1 As MNRestaurant.RSTAllTablesLookup
+    Friend WithEvents dgTableLookup As MNRestaurant.RSTAllTablesLookup
 
 End Class

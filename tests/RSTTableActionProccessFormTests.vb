@@ -11,15 +11,15 @@ Public Class RSTTableActionProccessFormTests
 
     Private Shared Function Codes(ByVal filter As Action(Of RSTTableActionProccessForm)) As String
         Using form As RSTTableActionProccessForm = Viewed(filter)
-            Return String.Join(",", form.MnDataGrid1.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Cells("rsttaCode").Value))
+            Return String.Join(",", form.ActionsGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Cells("rsttaCode").Value))
         End Using
     End Function
 
     <Fact()> Public Sub ViewListsTheActionsOfTheCheckedTypes()
         Using form As RSTTableActionProccessForm = Viewed(Sub(f) f.ActionTypeCheckedListBox.SetItemChecked(1, True))
-            Assert.Equal({102, "طلب"}, {form.MnDataGrid1.Rows(0).Cells("rsttaCode").Value, form.MnDataGrid1.Rows(0).Cells("rsttaTableActionType_ID_value").Value})
-            Assert.Equal(1, form.MnDataGrid1.Rows.Count)
-            Assert.Equal(6, form.MnDataGrid1.Columns("rsttaAddress").DisplayIndex)
+            Assert.Equal({102, "طلب"}, {form.ActionsGrid.Rows(0).Cells("rsttaCode").Value, form.ActionsGrid.Rows(0).Cells("rsttaTableActionType_ID_value").Value})
+            Assert.Equal(1, form.ActionsGrid.Rows.Count)
+            Assert.Equal(6, form.ActionsGrid.Columns("rsttaAddress").DisplayIndex)
         End Using
     End Sub
 
@@ -56,9 +56,9 @@ Public Class RSTTableActionProccessFormTests
 
     <Fact()> Public Sub AHiddenColumnLeavesGridAndReport()
         Using form As RSTTableActionProccessForm = Viewed(Sub(f) f.txtAddress.Text = "")
-            Dim address As Integer = form.MnDataGrid1.Columns("rsttaAddress").Index
+            Dim address As Integer = form.ActionsGrid.Columns("rsttaAddress").Index
             Answer(AddressOf form.btnColumns.PerformClick, Sub(dialog) DirectCast(dialog.Controls(0), CheckedListBox).SetItemChecked(address, False))
-            Assert.False(form.MnDataGrid1.Columns(address).Visible)
+            Assert.False(form.ActionsGrid.Columns(address).Visible)
             Assert.DoesNotContain("شارع", IO.File.ReadAllText(Answer(AddressOf form.btnPrint.PerformClick).Single()))
         End Using
     End Sub
@@ -68,7 +68,7 @@ Public Class RSTTableActionProccessFormTests
             form.Show()
             Assert.Empty(Answer(AddressOf form.mnuOpenAction.PerformClick))
             form.btnView.PerformClick()
-            form.MnDataGrid1.CurrentCell = form.MnDataGrid1.Rows(1).Cells("rsttaCode")
+            form.ActionsGrid.CurrentCell = form.ActionsGrid.Rows(1).Cells("rsttaCode")
             Dim shown As String = Answer(AddressOf form.mnuOpenAction.PerformClick).Single()
             Assert.Contains("102", shown)
             Assert.Contains("طريق الملكة 7", shown)
